@@ -1,0 +1,36 @@
+Imports System.Data.OleDb
+
+Public Class UnitPrice
+
+    ' Les variables de la page UnitPrice
+
+    Dim PricesConnection As OleDbConnection
+    Dim PriecesCommand As OleDbCommand
+    Dim PricesAdapter As OleDbDataAdapter
+    Dim PricesTable As New DataTable
+    Dim PricesManager As CurrencyManager
+
+
+    ' Lorsque le bouton de sauvegarde est cliqué
+    Private Sub PriceBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    ' Le chargement de la page
+    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.PriceTableAdapter.Fill(Me.PricesDataSet.Price)
+
+        ' Runs once after the fill, so only the first record shown gets this formatting.
+        PricesTextBox.Text = FormatNumber(PricesTextBox.Text)
+
+    End Sub
+
+    Private Sub PriceBindingNavigatorSaveItem_Click_1(ByVal sender As Object, ByVal e As EventArgs) Handles PriceBindingNavigatorSaveItem.Click
+        ' Validate and EndEdit first, so an edit still in the text box reaches the row UpdateAll
+        ' saves.
+        Me.Validate()
+        Me.PriceBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.PricesDataSet)
+
+    End Sub
+End Class
