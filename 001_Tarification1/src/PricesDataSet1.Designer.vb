@@ -541,3 +541,89 @@ Partial Public Class PricesDataSet1
         End Property
     End Class
 End Class
+
+Namespace PricesDataSetTableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class PriceTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _adapter As Global.System.Data.OleDb.OleDbDataAdapter
+        
+        Public Property ClearBeforeFill() As Boolean = true
+        
+        Private ReadOnly Property Adapter() As Global.System.Data.OleDb.OleDbDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        Private Sub InitAdapter()
+            Dim connection As Global.System.Data.OleDb.OleDbConnection = New Global.System.Data.OleDb.OleDbConnection(Global.Tarification1.My.MySettings.Default.PricesConnectionString)
+            Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter
+            Me._adapter.SelectCommand = New Global.System.Data.OleDb.OleDbCommand("SELECT Prices FROM Price", connection)
+            Me._adapter.InsertCommand = New Global.System.Data.OleDb.OleDbCommand("INSERT INTO Price (Prices) VALUES (@Prices)", connection)
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter With {.ParameterName = "@Prices", .SourceColumn = "Prices"})
+            Me._adapter.UpdateCommand = New Global.System.Data.OleDb.OleDbCommand("UPDATE Price SET Prices = @Prices WHERE Prices = @Original_Prices", connection)
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter With {.ParameterName = "@Prices", .SourceColumn = "Prices"})
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter With {.ParameterName = "@Original_Prices", .SourceColumn = "Prices", .SourceVersion = Global.System.Data.DataRowVersion.Original})
+            Me._adapter.DeleteCommand = New Global.System.Data.OleDb.OleDbCommand("DELETE FROM Price WHERE Prices = @Original_Prices", connection)
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter With {.ParameterName = "@Original_Prices", .SourceColumn = "Prices", .SourceVersion = Global.System.Data.DataRowVersion.Original})
+        End Sub
+        
+        Public Overloads Overridable Function Fill(ByVal dataTable As PricesDataSet1.PriceDataTable) As Integer
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Return Me.Adapter.Fill(dataTable)
+        End Function
+        
+        Public Overloads Overridable Function Update(ByVal dataRows() As Global.System.Data.DataRow) As Integer
+            Return Me.Adapter.Update(dataRows)
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Saves the changed rows of the dataset through its table adapter, in the order that UpdateOrder names.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class TableAdapterManager
+        Inherits Global.System.ComponentModel.Component
+        
+        Public Property UpdateOrder() As UpdateOrderOption
+        
+        Public Property PriceTableAdapter() As PriceTableAdapter
+        
+        Public Property BackupDataSetBeforeUpdate() As Boolean
+        
+        Public Overridable Function UpdateAll(ByVal dataSet As PricesDataSet1) As Integer
+            Dim states() As Global.System.Data.DataViewRowState = {Global.System.Data.DataViewRowState.Added, Global.System.Data.DataViewRowState.ModifiedCurrent, Global.System.Data.DataViewRowState.Deleted}
+            If (Me.UpdateOrder = UpdateOrderOption.UpdateInsertDelete) Then
+                states = {Global.System.Data.DataViewRowState.ModifiedCurrent, Global.System.Data.DataViewRowState.Added, Global.System.Data.DataViewRowState.Deleted}
+            End If
+            Dim result As Integer = 0
+            For Each state As Global.System.Data.DataViewRowState In states
+                result = (result + Me.PriceTableAdapter.Update(dataSet.Price.Select(Nothing, Nothing, state)))
+            Next
+            Return result
+        End Function
+        
+        '''<summary>
+        '''Update Order Option
+        '''</summary>
+        Public Enum UpdateOrderOption
+            
+            InsertUpdateDelete = 0
+            
+            UpdateInsertDelete = 1
+        End Enum
+    End Class
+End Namespace

@@ -581,3 +581,77 @@ Public Class PasswordDataSet1
         End Property
     End Class
 End Class
+
+Namespace PasswordDataSet1TableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class PasswordTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _adapter As Global.System.Data.SqlServerCe.SqlCeDataAdapter
+        
+        Public Property ClearBeforeFill() As Boolean = true
+        
+        Private ReadOnly Property Adapter() As Global.System.Data.SqlServerCe.SqlCeDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        Private Sub InitAdapter()
+            Dim connection As Global.System.Data.SqlServerCe.SqlCeConnection = New Global.System.Data.SqlServerCe.SqlCeConnection(Global.Tarification1.My.MySettings.Default.PasswordConnectionString)
+            Me._adapter = New Global.System.Data.SqlServerCe.SqlCeDataAdapter
+            Me._adapter.InsertCommand = New Global.System.Data.SqlServerCe.SqlCeCommand("INSERT INTO [Password] ([UserName], [Password]) VALUES (@p1, @p2)", connection)
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter With {.ParameterName = "@p1", .SourceColumn = "UserName"})
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter With {.ParameterName = "@p2", .SourceColumn = "Password"})
+        End Sub
+        
+        Public Overloads Overridable Function Update(ByVal dataRows() As Global.System.Data.DataRow) As Integer
+            Return Me.Adapter.Update(dataRows)
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Saves the changed rows of the dataset through its table adapter, in the order that UpdateOrder names.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class TableAdapterManager
+        Inherits Global.System.ComponentModel.Component
+        
+        Public Property UpdateOrder() As UpdateOrderOption
+        
+        Public Property PasswordTableAdapter() As PasswordTableAdapter
+        
+        Public Property BackupDataSetBeforeUpdate() As Boolean
+        
+        Public Overridable Function UpdateAll(ByVal dataSet As PasswordDataSet1) As Integer
+            Dim states() As Global.System.Data.DataViewRowState = {Global.System.Data.DataViewRowState.Added, Global.System.Data.DataViewRowState.ModifiedCurrent, Global.System.Data.DataViewRowState.Deleted}
+            If (Me.UpdateOrder = UpdateOrderOption.UpdateInsertDelete) Then
+                states = {Global.System.Data.DataViewRowState.ModifiedCurrent, Global.System.Data.DataViewRowState.Added, Global.System.Data.DataViewRowState.Deleted}
+            End If
+            Dim result As Integer = 0
+            For Each state As Global.System.Data.DataViewRowState In states
+                result = (result + Me.PasswordTableAdapter.Update(dataSet.Password.Select(Nothing, Nothing, state)))
+            Next
+            Return result
+        End Function
+        
+        '''<summary>
+        '''Update Order Option
+        '''</summary>
+        Public Enum UpdateOrderOption
+            
+            InsertUpdateDelete = 0
+            
+            UpdateInsertDelete = 1
+        End Enum
+    End Class
+End Namespace

@@ -53,7 +53,7 @@ Partial Class ATarification
         Me.lblPrice = New System.Windows.Forms.Label()
         Me.PricesTextBox = New System.Windows.Forms.TextBox()
         Me.PriceBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.PricesDataSet = New Tarification1.PricesDataSet()
+        Me.PricesDataSet = New Tarification1.PricesDataSet1()
         Me.lblChange = New System.Windows.Forms.Label()
         Me.lblCash = New System.Windows.Forms.Label()
         Me.Cashx = New System.Windows.Forms.TextBox()
@@ -1126,7 +1126,7 @@ Partial Class ATarification
     Friend WithEvents Trouver As System.Windows.Forms.TextBox
     Friend WithEvents BtnFind As System.Windows.Forms.Button
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
-    Friend WithEvents PricesDataSet As Tarification1.PricesDataSet
+    Friend WithEvents PricesDataSet As Tarification1.PricesDataSet1
     Friend WithEvents PriceBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents PriceTableAdapter As Tarification1.PricesDataSetTableAdapters.PriceTableAdapter
     Friend WithEvents TableAdapterManager As Tarification1.PricesDataSetTableAdapters.TableAdapterManager

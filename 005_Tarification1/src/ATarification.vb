@@ -260,37 +260,37 @@ Public Class ATarification
         ' years. Math.Round rounds to nearest, so 9,350 days (25.6 years) gives 26, which then
         ' counts as over 25 in BtnCalculer_Click. Under about a year only a message is shown and
         ' TxtAgex is left as it was.
-        If Int(DateDiff(DateInterval.DayOfYear, DtpNaissancex.Text, Today, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)) / 365.25 > 1 Then
-            TxtAgex.Text = Math.Round(Int(DateDiff(DateInterval.DayOfYear, DtpNaissancex.Text, Today.Date, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)) / 365.25)
+        If Int(DateDiff(DateInterval.DayOfYear, DtpNaissancex.Value, Today, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)) / 365.25 > 1 Then
+            TxtAgex.Text = Math.Round(Int(DateDiff(DateInterval.DayOfYear, DtpNaissancex.Value, Today.Date, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)) / 365.25)
         Else
-            MsgBox((Mid(CStr(Int(DateDiff(DateInterval.DayOfYear, DtpNaissancex.Text, Today, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)) / 365.25), 1, 3) * 10.0 & "Month"))
+            MsgBox((Mid(CStr(Int(DateDiff(DateInterval.DayOfYear, DtpNaissancex.Value, Today, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)) / 365.25), 1, 3) * 10.0 & "Month"))
         End If
     End Sub
 
     Private Sub BtnPeriode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPeriode.Click
         ' Same rule as BtnAge_Click, applied to DtpPermisx and written to TxtPeriodex.
-        If Int(DateDiff(DateInterval.DayOfYear, DtpPermisx.Text, Today, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)) / 365.25 > 1 Then
-            TxtPeriodex.Text = Math.Round(Int(DateDiff(DateInterval.DayOfYear, DtpPermisx.Text, Today.Date, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)) / 365.25)
+        If Int(DateDiff(DateInterval.DayOfYear, DtpPermisx.Value, Today, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)) / 365.25 > 1 Then
+            TxtPeriodex.Text = Math.Round(Int(DateDiff(DateInterval.DayOfYear, DtpPermisx.Value, Today.Date, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)) / 365.25)
         Else
-            MsgBox((Mid(CStr(Int(DateDiff(DateInterval.DayOfYear, DtpPermisx.Text, Today, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)) / 365.25), 1, 3) * 10.0 & "Month"))
+            MsgBox((Mid(CStr(Int(DateDiff(DateInterval.DayOfYear, DtpPermisx.Value, Today, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)) / 365.25), 1, 3) * 10.0 & "Month"))
         End If
     End Sub
 
     Private Sub BtnPeriMEC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPeriMEC.Click
         ' Same rule as BtnAge_Click, applied to DtpMecx and written to TxtPeriodeDeMECx.
-        If Int(DateDiff(DateInterval.DayOfYear, DtpMecx.Text, Today, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)) / 365.25 > 1 Then
-            TxtPeriodeDeMECx.Text = Math.Round(Int(DateDiff(DateInterval.DayOfYear, DtpMecx.Text, Today.Date, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)) / 365.25)
+        If Int(DateDiff(DateInterval.DayOfYear, DtpMecx.Value, Today, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)) / 365.25 > 1 Then
+            TxtPeriodeDeMECx.Text = Math.Round(Int(DateDiff(DateInterval.DayOfYear, DtpMecx.Value, Today.Date, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)) / 365.25)
         Else
-            MsgBox((Mid(CStr(Int(DateDiff(DateInterval.DayOfYear, DtpMecx.Text, Today, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)) / 365.25), 1, 3) * 10.0 & "Month"))
+            MsgBox((Mid(CStr(Int(DateDiff(DateInterval.DayOfYear, DtpMecx.Value, Today, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)) / 365.25), 1, 3) * 10.0 & "Month"))
         End If
     End Sub
 
     Private Sub BtnPeriAC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPeriAC.Click
         ' Same rule as BtnAge_Click, applied to Dtpacquisationx and written to TxtPeriodeACx.
-        If Int(DateDiff(DateInterval.DayOfYear, Dtpacquisationx.Text, Today, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)) / 365.25 > 1 Then
-            TxtPeriodeACx.Text = Math.Round(Int(DateDiff(DateInterval.DayOfYear, Dtpacquisationx.Text, Today.Date, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)) / 365.25)
+        If Int(DateDiff(DateInterval.DayOfYear, Dtpacquisationx.Value, Today, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)) / 365.25 > 1 Then
+            TxtPeriodeACx.Text = Math.Round(Int(DateDiff(DateInterval.DayOfYear, Dtpacquisationx.Value, Today.Date, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)) / 365.25)
         Else
-            MsgBox((Mid(CStr(Int(DateDiff(DateInterval.DayOfYear, Dtpacquisationx.Text, Today, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)) / 365.25), 1, 3) * 10.0 & " Months"))
+            MsgBox((Mid(CStr(Int(DateDiff(DateInterval.DayOfYear, Dtpacquisationx.Value, Today, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)) / 365.25), 1, 3) * 10.0 & " Months"))
         End If
     End Sub
 
@@ -651,7 +651,7 @@ Public Class ATarification
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Form3.Show()
+        ChangePassword.Show()
     End Sub
 
     ''' <summary>
@@ -756,7 +756,7 @@ Public Class ATarification
     Private Sub cmddetails_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmddetails.Click
         ' Hiding rather than closing keeps this form alive, so FormClosing and its database write
         ' do not run at this point.
-        Password1.Show()
+        CompanyDetails.Show()
         Me.Hide()
     End Sub
 

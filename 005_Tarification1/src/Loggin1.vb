@@ -62,7 +62,7 @@ Public Class Loggin1
     End Sub
 
     Private Sub BtnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnEdit.Click
-        Form3.Show()
+        ChangePassword.Show()
         Me.Hide()
     End Sub
 End Class

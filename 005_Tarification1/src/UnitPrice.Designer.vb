@@ -25,7 +25,7 @@ Partial Class UnitPrice
         Me.components = New System.ComponentModel.Container()
         Dim PricesLabel As System.Windows.Forms.Label
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(UnitPrice))
-        Me.PricesDataSet = New Tarification1.PricesDataSet()
+        Me.PricesDataSet = New Tarification1.PricesDataSet1()
         Me.PriceBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.PriceTableAdapter = New Tarification1.PricesDataSetTableAdapters.PriceTableAdapter()
         Me.TableAdapterManager = New Tarification1.PricesDataSetTableAdapters.TableAdapterManager()
@@ -217,7 +217,7 @@ Partial Class UnitPrice
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents PricesDataSet As Tarification1.PricesDataSet
+    Friend WithEvents PricesDataSet As Tarification1.PricesDataSet1
     Friend WithEvents PriceBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents PriceTableAdapter As Tarification1.PricesDataSetTableAdapters.PriceTableAdapter
     Friend WithEvents TableAdapterManager As Tarification1.PricesDataSetTableAdapters.TableAdapterManager

@@ -42,7 +42,7 @@ Public Class logging
     End Sub
 
     Private Sub btnModify_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnModify.Click
-        Form3.Show()
+        ChangePassword.Show()
         Me.Hide()
     End Sub
 
