@@ -78,6 +78,15 @@ Friend Module Harness
         button.PerformClick()
     End Sub
 
+    ''' <summary>Lets the UI thread handle its messages (timers among them) for a while.</summary>
+    Friend Sub Pump(ByVal milliseconds As Integer)
+        Dim until As Date = Date.Now.AddMilliseconds(milliseconds)
+        While Date.Now < until
+            Application.DoEvents()
+            Thread.Sleep(10)
+        End While
+    End Sub
+
     ''' <summary>Runs SQL with its values as parameters @p0, @p1, … on a database file of DataFolder.</summary>
     Friend Sub Execute(ByVal database As String, ByVal sql As String, ByVal ParamArray values() As Object)
         Using connection As New SqliteConnection("Data Source=" & Path.Combine(DataFolder, database)), command As SqliteCommand = Prepare(connection, sql, values)

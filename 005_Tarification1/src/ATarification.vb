@@ -634,9 +634,9 @@ Public Class ATarification
             ' whatever it held. Example: cash of 1000 against 720 gives 280.
             If Val(Cashx.Text) > Val(TxtPrixaPayerx.Text) Then Changex.Text = Val(Cashx.Text) - Val(TxtPrixaPayerx.Text)
 
-            Cashx.Text = Format(Cashx.Text, "#,##0.00")
-            TxtPrixaPayerx.Text = (Format(TxtPrixaPayerx.Text, "#,##0.00"))
-            TxtReductionx.Text = (Format(TxtReductionx.Text, "#,##0.00"))
+            Cashx.Text = Format(Val(Cashx.Text), "#,##0.00")
+            TxtPrixaPayerx.Text = (Format(Val(TxtPrixaPayerx.Text), "#,##0.00"))
+            TxtReductionx.Text = (Format(Val(TxtReductionx.Text), "#,##0.00"))
         End If
 
 
@@ -750,7 +750,7 @@ Public Class ATarification
     End Sub
 
     Private Sub Changex_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Changex.TextChanged
-        Changex.Text = Format(Changex.Text, "#,##0.00")
+        If IsNumeric(Changex.Text) Then Changex.Text = Format(CDbl(Changex.Text), "#,##0.00")
     End Sub
 
     Private Sub cmddetails_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmddetails.Click
