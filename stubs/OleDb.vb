@@ -83,8 +83,6 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         Protected Overrides Sub ApplyParameterInfo(ByVal parameter As DbParameter, ByVal row As DataRow, ByVal statementType As StatementType, ByVal whereClause As Boolean)
-            ' A reused parameter may still carry the Int32 type of an earlier null test.
-            parameter.ResetDbType()
         End Sub
 
         Protected Overloads Overrides Function GetParameterName(ByVal parameterOrdinal As Integer) As String

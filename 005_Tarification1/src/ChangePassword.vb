@@ -9,7 +9,7 @@ Public Class ChangePassword
     Dim Pass2Manager As CurrencyManager
 
 
-    Private Sub BtnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BtnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCancel.Click
         Me.Hide()
     End Sub
 

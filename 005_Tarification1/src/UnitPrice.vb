@@ -28,7 +28,7 @@ Public Class UnitPrice
     Private Sub PriceBindingNavigatorSaveItem_Click_1(ByVal sender As Object, ByVal e As EventArgs) Handles PriceBindingNavigatorSaveItem.Click
         ' Validate and EndEdit first, so an edit still in the text box reaches the row UpdateAll
         ' saves.
-        Me.Validate()
+        Me.ValidateChildren()
         Me.PriceBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.PricesDataSet)
 
