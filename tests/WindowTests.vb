@@ -66,7 +66,7 @@ End Class
 Public Class ChangePasswordTests
 
     <Fact>
-    Public Sub EditWritesTheNewUserNameAndPasswordThatTheLogInThenAccepts()
+    Public Sub EditWritesTheNewUserNameAndPasswordThatTheLogInThenAcceptsAndCancelWritesNothing()
         RunOnUiThread(
             Sub()
                 Dim main As ATarification = Tarification1.My.Forms.ATarification
@@ -75,6 +75,12 @@ Public Class ChangePasswordTests
                 Click(Tarification1.My.Forms.Loggin1.BtnEdit)
                 Dim change As ChangePassword = Tarification1.My.Forms.ChangePassword
                 Assert.True(change.Visible)
+                Type(change.UserName, "Jacques")
+                Click(change.BtnCancel)
+                Assert.False(change.Visible)
+                Assert.Equal({"1234", "Admin"}, Query("Pass2.mdb", "SELECT Passe, UserName FROM Pass2").Single())
+                Click(main.BtnPriceSet)
+                Click(Tarification1.My.Forms.Loggin1.BtnEdit)
                 Type(change.UserName, "Paul")
                 Type(change.Password, "abcd")
                 Click(change.BtnEnter)
@@ -96,7 +102,7 @@ End Class
 Public Class CompanyDetailsTests
 
     <Fact>
-    Public Sub PlusWritesTheEditedDetailsThenShowsTheMainWindowAgain()
+    Public Sub PlusWritesTheEditedDetailsOrCancelsThenShowsTheMainWindowAgain()
         RunOnUiThread(
             Sub()
                 Dim main As ATarification = Tarification1.My.Forms.ATarification
@@ -105,6 +111,12 @@ Public Class CompanyDetailsTests
                 Assert.False(main.Visible)
                 Dim details As CompanyDetails = Tarification1.My.Forms.CompanyDetails
                 Assert.Equal("Assurance Auto", details.CompanyName.Text)
+                Type(details.CompanyName, "Autre Assurance")
+                Click(details.CmdCancel)
+                Assert.True(main.Visible)
+                Assert.False(details.Visible)
+                Assert.Equal("Assurance Auto", Query("Details.mdb", "SELECT CompanyName FROM Details").Single()(0))
+                Click(main.cmddetails)
                 Type(details.CompanyName, "Nouvelle Assurance")
                 Type(details.Tele, "04 00 00 00 00")
                 Click(details.CmdOk)
