@@ -66,6 +66,12 @@ Friend Module Harness
         Next
     End Sub
 
+    ''' <summary>Shows the program's main window, as its start does.</summary>
+    Friend Function ShowMainWindow() As Tarification1.ATarification
+        Tarification1.My.Forms.ATarification.Show()
+        Return Tarification1.My.Forms.ATarification
+    End Function
+
     ''' <summary>Types into a control as a user does: it has the focus while its text changes.</summary>
     Friend Sub Type(ByVal control As Control, ByVal text As String)
         control.Select()

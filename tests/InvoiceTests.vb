@@ -21,8 +21,7 @@ Public Class InvoiceTests
         RunOnUiThread(
             Sub()
                 Execute("Tarife.mdb", "INSERT INTO Tarif (TxtNom, TxtPrenom) VALUES (@p0, @p1)", "Dupont", "Jean")
-                Dim main As ATarification = Tarification1.My.Forms.ATarification
-                main.Show()
+                Dim main As ATarification = ShowMainWindow()
                 Dim pages() As PreviewPageInfo = Nothing
                 OnDialog = Sub(dialog)
                                Dim controller As New PreviewPrintController()
@@ -45,8 +44,7 @@ Public Class InvoiceTests
     Public Sub ImprimerWantsAUserNameOfThreeToTwentyLettersThatIsNotANumber()
         RunOnUiThread(
             Sub()
-                Dim main As ATarification = Tarification1.My.Forms.ATarification
-                main.Show()
+                Dim main As ATarification = ShowMainWindow()
                 OnDialog = Sub(dialog) Boxes.Add("preview")
                 For Each name As String In {"", "12345", "Al", "Abcdefghijklmnopqrstu"}
                     Type(main.UserName, name)
@@ -74,8 +72,7 @@ Public Class CalculatorTests
                 Dim searched As String = Environment.GetEnvironmentVariable("PATH")
                 Environment.SetEnvironmentVariable("PATH", folder & ":" & searched)
                 Try
-                    Dim main As ATarification = Tarification1.My.Forms.ATarification
-                    main.Show()
+                    Dim main As ATarification = ShowMainWindow()
                     Click(main.CmdCal)
                     Dim until As Date = Date.Now.AddSeconds(10)
                     While Not File.Exists(Path.Combine(DataFolder, "calculator started")) AndAlso Date.Now < until

@@ -6,8 +6,7 @@ Public Class MainWindowTests
         For Each name As String In names
             Execute("Tarife.mdb", "INSERT INTO Tarif (TxtNom, TxtPrenom, DtpNaissance) VALUES (@p0, @p1, @p2)", name, "Jean " & name, "06/15/1990")
         Next
-        Dim main As ATarification = Tarification1.My.Forms.ATarification
-        main.Show()
+        Dim main As ATarification = ShowMainWindow()
         Return main
     End Function
 
@@ -75,8 +74,7 @@ Public Class FindTests
         RunOnUiThread(
             Sub()
                 Execute("Tarife.mdb", "INSERT INTO Tarif (TxtNom) VALUES ('Martin'), ('Bernard'), ('Dupont')")
-                Dim main As ATarification = Tarification1.My.Forms.ATarification
-                main.Show()
+                Dim main As ATarification = ShowMainWindow()
                 Type(main.Trouver, "dupont")
                 Click(main.BtnFind)
                 Assert.Equal("Dupont", main.TxtNomx.Text)
@@ -109,8 +107,7 @@ Public Class DateTests
     Public Sub TheEqualsButtonsGiveTheAgeAndPeriodsInYearsOrAMessageUnderAYear()
         RunOnUiThread(
             Sub()
-                Dim main As ATarification = Tarification1.My.Forms.ATarification
-                main.Show()
+                Dim main As ATarification = ShowMainWindow()
                 main.DtpNaissancex.Value = Date.Today.AddYears(-30)
                 main.DtpPermisx.Value = Date.Today.AddYears(-12)
                 main.DtpMecx.Value = Date.Today.AddYears(-5)
@@ -132,8 +129,7 @@ End Class
 Public Class PriceTests
 
     Private Shared Function Calculate(ByVal sex As String, ByVal age As String, ByVal horsepower As String) As ATarification
-        Dim main As ATarification = Tarification1.My.Forms.ATarification
-        main.Show()
+        Dim main As ATarification = ShowMainWindow()
         Type(main.cboSexx, sex)
         Type(main.TxtAgex, age)
         Type(main.Cbocheveuxx, horsepower)

@@ -14,8 +14,7 @@ Public Class SetPriceTests
     Public Sub SetPriceLogsInThenAddsEditsDeletesAndSavesThePrices()
         RunOnUiThread(
             Sub()
-                Dim main As ATarification = Tarification1.My.Forms.ATarification
-                main.Show()
+                Dim main As ATarification = ShowMainWindow()
                 Click(main.BtnPriceSet)
                 Dim login As Loggin1 = LogInAs("Admin", "1234")
                 Assert.False(login.Visible)
@@ -43,8 +42,7 @@ Public Class SetPriceTests
         RunOnUiThread(
             Sub()
                 Execute("Pass2.mdb", "INSERT INTO Pass2 (Passe, UserName) VALUES (@p0, @p1)", "abcd", "Paul")
-                Dim main As ATarification = Tarification1.My.Forms.ATarification
-                main.Show()
+                Dim main As ATarification = ShowMainWindow()
                 Click(main.BtnPriceSet)
                 main.Hide()
                 Dim login As Loggin1 = LogInAs("Admin", "abcd")
@@ -69,8 +67,7 @@ Public Class ChangePasswordTests
     Public Sub EditWritesTheNewUserNameAndPasswordThatTheLogInThenAcceptsAndCancelWritesNothing()
         RunOnUiThread(
             Sub()
-                Dim main As ATarification = Tarification1.My.Forms.ATarification
-                main.Show()
+                Dim main As ATarification = ShowMainWindow()
                 Click(main.BtnPriceSet)
                 Click(Tarification1.My.Forms.Loggin1.BtnEdit)
                 Dim change As ChangePassword = Tarification1.My.Forms.ChangePassword
@@ -105,8 +102,7 @@ Public Class CompanyDetailsTests
     Public Sub PlusWritesTheEditedDetailsOrCancelsThenShowsTheMainWindowAgain()
         RunOnUiThread(
             Sub()
-                Dim main As ATarification = Tarification1.My.Forms.ATarification
-                main.Show()
+                Dim main As ATarification = ShowMainWindow()
                 Click(main.cmddetails)
                 Assert.False(main.Visible)
                 Dim details As CompanyDetails = Tarification1.My.Forms.CompanyDetails
