@@ -6,8 +6,7 @@ Public Class MainWindowTests
         For Each name As String In names
             Execute("Tarife.mdb", "INSERT INTO Tarif (TxtNom, TxtPrenom, DtpNaissance) VALUES (@p0, @p1, @p2)", name, "Jean " & name, "06/15/1990")
         Next
-        Dim main As ATarification = ShowMainWindow()
-        Return main
+        Return ShowMainWindow()
     End Function
 
     <Fact>
