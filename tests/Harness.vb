@@ -43,8 +43,12 @@ Friend Module Harness
                     failure = ex
                 End Try
                 watcher.Dispose()
-                For Each form As Form In Application.OpenForms.Cast(Of Form).ToList()
-                    form.Dispose()
+                ' Forms left to the finalizer would be disposed off this thread, which Mono's
+                ' Windows Forms does not survive.
+                Dim forms As Object = Tarification1.My.Forms
+                For Each field As FieldInfo In forms.GetType().GetFields()
+                    Dim form As Form = TryCast(field.GetValue(forms), Form)
+                    If form IsNot Nothing Then form.Dispose()
                 Next
             End Sub)
         ui.SetApartmentState(ApartmentState.STA)
