@@ -3,7 +3,7 @@
 # there is no display, with the PDF printer (stubs/printer.sh) and stubs/ on PATH.
 set -e
 cd "$(dirname "$0")"
-export LANG=C.UTF-8 PATH="$PWD/../stubs:$PATH"
+export LC_ALL=C.UTF-8 PATH="$PWD/../stubs:$PATH"
 bash ../stubs/printer.sh
 dotnet build Tests.vbproj -nologo -v q
 runner="$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
