@@ -76,6 +76,15 @@ Friend Module Harness
         Return Tarification1.My.Forms.ATarification
     End Function
 
+    ''' <summary>Enters a user name and password in the log-in window, then clicks OK.</summary>
+    Friend Function LogInAs(ByVal user As String, ByVal password As String) As Tarification1.Loggin1
+        Dim login As Tarification1.Loggin1 = Tarification1.My.Forms.Loggin1
+        Type(login.UserName, user)
+        Type(login.Password, password)
+        Click(login.BtnEnter)
+        Return login
+    End Function
+
     ''' <summary>Types into a control as a user does: it has the focus while its text changes.</summary>
     Friend Sub Type(ByVal control As Control, ByVal text As String)
         control.Select()

@@ -2,14 +2,6 @@ Imports Tarification1
 
 Public Class SetPriceTests
 
-    Private Shared Function LogInAs(ByVal user As String, ByVal password As String) As Loggin1
-        Dim login As Loggin1 = Tarification1.My.Forms.Loggin1
-        Type(login.UserName, user)
-        Type(login.Password, password)
-        Click(login.BtnEnter)
-        Return login
-    End Function
-
     <Fact>
     Public Sub SetPriceLogsInThenAddsEditsDeletesAndSavesThePrices()
         RunOnUiThread(
@@ -86,10 +78,7 @@ Public Class ChangePasswordTests
                 Assert.Equal({"abcd", "Paul"}, Query("Pass2.mdb", "SELECT Passe, UserName FROM Pass2").Single())
                 Tarification1.My.Forms.Loggin1 = Nothing
                 Click(main.BtnPriceSet)
-                Dim login As Loggin1 = Tarification1.My.Forms.Loggin1
-                Type(login.UserName, "Paul")
-                Type(login.Password, "abcd")
-                Click(login.BtnEnter)
+                LogInAs("Paul", "abcd")
                 Assert.True(Tarification1.My.Forms.UnitPrice.Visible)
             End Sub)
     End Sub
