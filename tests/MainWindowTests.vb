@@ -36,12 +36,17 @@ Public Class MainWindowTests
                 Click(main.Add)
                 Type(main.TxtNomx, "Bernard")
                 Type(main.TxtPrenomTextBox, "Anne")
+                main.DtpNaissancex.Value = Date.Today.AddYears(-46)
+                Click(main.BtnAge)
+                Type(main.cboSexx, "F")
+                Type(main.Cbocheveuxx, "4")
+                Click(main.BtnCalculer)
                 Click(main.Save)
                 Assert.Equal("Bernard", main.TxtNomx.Text)
                 main.Close()
-                Dim rows = Query("Tarife.mdb", "SELECT TxtNom, TxtPrenom FROM Tarif ORDER BY TxtNom")
-                Assert.Equal({"Bernard", "Anne"}, rows(0))
-                Assert.Equal({"Martin", "Paul"}, rows(1))
+                Dim rows = Query("Tarife.mdb", "SELECT TxtNom, TxtPrenom, TxtAge, TxtReduction, TxtPrixaPayer FROM Tarif ORDER BY TxtNom")
+                Assert.Equal({"Bernard", "Anne", "46", "424", "576"}, rows(0))
+                Assert.Equal({"Martin", "Paul"}, rows(1).Take(2))
             End Sub)
     End Sub
 
@@ -137,7 +142,7 @@ Public Class PriceTests
     End Function
 
     <Theory>
-    <InlineData("F", "30", "4", "424", "576", "42.40%")>
+    <InlineData("F", "30", "4", "508.8", "691.2", "42.40%", 1200)>
     <InlineData("F", "30", "6", "352", "648", "35.20%")>
     <InlineData("F", "30", "8", "280", "720", "28.00%")>
     <InlineData("F", "25", "4", "360", "640", "36.00%")>
@@ -149,9 +154,10 @@ Public Class PriceTests
     <InlineData("M", "20", "1", "200", "800", "20.00%")>
     <InlineData("M", "20", "7", "100", "900", "10.00%")>
     <InlineData("M", "20", "8", "0", "1000", "0.00%")>
-    Public Sub CalculerGivesTheReductionBySexAgeAndHorsepower(ByVal sex As String, ByVal age As String, ByVal horsepower As String, ByVal reduction As String, ByVal toPay As String, ByVal percentage As String)
+    Public Sub CalculerGivesTheReductionBySexAgeAndHorsepower(ByVal sex As String, ByVal age As String, ByVal horsepower As String, ByVal reduction As String, ByVal toPay As String, ByVal percentage As String, Optional ByVal price As Integer = 1000)
         RunOnUiThread(
             Sub()
+                Execute("Prices.mdb", "UPDATE Price SET Prices = @p0", price)
                 Dim main As ATarification = Calculate(sex, age, horsepower)
                 Assert.Equal({reduction, toPay, percentage}, {main.TxtReductionx.Text, main.TxtPrixaPayerx.Text, main.txtPercentage.Text})
                 Assert.Empty(Boxes)

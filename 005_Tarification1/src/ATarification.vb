@@ -227,7 +227,7 @@ Public Class ATarification
             TxtPrixaPayerx.Text = PricesTextBox.Text - Val(TxtReductionx.Text)
 
         End If
-        txtPercentage.Text = Val(TxtReductionx.Text) / Val(PricesTextBox.Text) / 1000
+        txtPercentage.Text = Val(TxtReductionx.Text) / PricesTextBox.Text
         txtPercentage.Text = FormatPercent(txtPercentage.Text)
 
     End Sub
@@ -703,6 +703,7 @@ Public Class ATarification
 
 
         'Save the edited data to the DataTable
+        Me.ValidateChildren()
         TarifeManager.EndCurrentEdit()
 
         TarifeTable.DefaultView.Sort = "TxtNom"
