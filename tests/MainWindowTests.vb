@@ -1,4 +1,4 @@
-Imports Tarification1
+﻿Imports Tarification1
 
 Public Class MainWindowTests
 
@@ -47,6 +47,19 @@ Public Class MainWindowTests
                 Dim rows = Query("Tarife.mdb", "SELECT TxtNom, TxtPrenom, TxtAge, TxtReduction, TxtPrixaPayer FROM Tarif ORDER BY TxtNom")
                 Assert.Equal({"Bernard", "Anne", "46", "424", "576"}, rows(0))
                 Assert.Equal({"Martin", "Paul"}, rows(1).Take(2))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ASaveThatFailsWhenTheWindowClosesIsShown()
+        RunOnUiThread(
+            Sub()
+                Dim main As ATarification = Start("Martin")
+                Type(main.TxtPrenomTextBox, "Paul")
+                Click(main.Save)
+                Execute("Tarife.mdb", "DELETE FROM Tarif")
+                main.Close()
+                Assert.Single(Boxes)
             End Sub)
     End Sub
 
@@ -195,6 +208,8 @@ Public Class PriceTests
             Sub()
                 Dim main As ATarification = Calculate("F", "30", "4")
                 Type(main.Cashx, "2000")
+                Click(main.BtnCompute)
+                Assert.Equal({"1,424.00", "2,000.00", "576.00", "424.00"}, {main.Changex.Text, main.Cashx.Text, main.TxtPrixaPayerx.Text, main.TxtReductionx.Text})
                 Click(main.BtnCompute)
                 Assert.Equal({"1,424.00", "2,000.00", "576.00", "424.00"}, {main.Changex.Text, main.Cashx.Text, main.TxtPrixaPayerx.Text, main.TxtReductionx.Text})
                 Assert.Empty(Boxes)

@@ -1,4 +1,4 @@
-Imports Tarification1
+﻿Imports Tarification1
 
 Public Class SetPriceTests
 
@@ -26,6 +26,20 @@ Public Class SetPriceTests
                 prices.PriceBindingNavigatorSaveItem.PerformClick()
                 Assert.Equal({1500L}, Query("Prices.mdb", "SELECT Prices FROM Price").Select(Function(row) row(0)))
                 Assert.Empty(Boxes)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheMainWindowAndSetPriceOpenOnAnEmptyPriceTable()
+        RunOnUiThread(
+            Sub()
+                Execute("Prices.mdb", "DELETE FROM Price")
+                Dim main As ATarification = ShowMainWindow()
+                Assert.Equal({"", "Admin"}, {main.PricesTextBox.Text, main.UserName.Text})
+                Click(main.BtnPriceSet)
+                LogInAs("Admin", "1234")
+                Assert.True(Tarification1.My.Forms.UnitPrice.Visible)
+                Assert.Equal("", Tarification1.My.Forms.UnitPrice.PricesTextBox.Text)
             End Sub)
     End Sub
 
@@ -109,6 +123,28 @@ Public Class CompanyDetailsTests
                 Assert.True(main.Visible)
                 Assert.Equal({"Details has been changed"}, Boxes)
                 Assert.Equal({"Bienvenue", "Nouvelle Assurance", "04 00 00 00 00"}, Query("Details.mdb", "SELECT AnimationBar, CompanyName, Tele FROM Details").Single())
+            End Sub)
+    End Sub
+
+End Class
+
+Public Class DeleteControleTests
+
+    <Fact>
+    Public Sub EffacerAndOkDeleteOnlyForTheUserNameAndPasswordAndTheDeleteReachesTheDatabase()
+        RunOnUiThread(
+            Sub()
+                Execute("Tarife.mdb", "INSERT INTO Tarif (TxtNom) VALUES ('Martin'), ('Bernard')")
+                Dim control As deleteControle = Tarification1.My.Forms.deleteControle
+                control.Show()
+                Answers.Enqueue(DialogResult.Yes)
+                Click(control.BtnDelete)
+                Assert.Equal({"Mot de Passe invalide!S'il vous palit Essayer de nouveau" & Chr(13) & "Or the Field Is Empty."}, Boxes)
+                Type(control.UserName, "Admin")
+                Type(control.Password, "1234")
+                Answers.Enqueue(DialogResult.Yes)
+                Click(control.BtnEnter)
+                Assert.Equal({"Martin"}, Query("Tarife.mdb", "SELECT TxtNom FROM Tarif").Select(Function(row) row(0)))
             End Sub)
     End Sub
 

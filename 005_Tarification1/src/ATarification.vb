@@ -19,10 +19,11 @@ Public Class ATarification
             ' commands from its SELECT. Without it, Update has no command for changed rows.
             MyCommand = New OleDbCommandBuilder(TarifeAdapter)
             ' This is the only place where rows added, edited or removed on this form reach
-            ' Tarife.mdb. Errors are caught and ignored so that closing and the cleanup below
-            ' still go ahead.
+            ' Tarife.mdb. An error is shown, then closing and the cleanup below still go ahead.
             TarifeAdapter.Update(TarifeTable)
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Erreur de base de données Sauvegarde", _
+                MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
         ' These objects are created only in Form1_Load, so this cleanup relies on the load having
@@ -82,9 +83,9 @@ Public Class ATarification
         TarifeManager = CType(Me.BindingContext(TarifeTable), CurrencyManager)
         Timer1.Enabled = True
         Me.PriceTableAdapter.Fill(Me.PricesDataSet.Price)
-        ' Reformats the first Price row's value for display. This expects at least one Price row,
-        ' since an empty text cannot be converted to a number.
-        PricesTextBox.Text = FormatNumber(PricesTextBox.Text)
+        ' Reformats the first Price row's value for display. With no Price row the text stays
+        ' empty, since an empty text cannot be converted to a number.
+        If PricesTextBox.Text <> "" Then PricesTextBox.Text = FormatNumber(PricesTextBox.Text)
 
         Pass1Connection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Pass1.mdb")
         Pass1Connection.Open()
@@ -617,8 +618,8 @@ Public Class ATarification
     ''' </summary>
     Private Sub BtnCompute_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCompute.Click
 
-        ' Val reads only up to the first comma, so a value already formatted as 1,000.00 counts as
-        ' 1 in the comparisons below.
+        ' CDbl reads a value already formatted as 1,000.00 whole, so that Compute may run again on
+        ' its own result.
         If TxtPrixaPayerx.Text = "" Or Not IsNumeric(Cashx.Text) Then
             MessageBox.Show("S'il vous plait entrer le montant à calculer", "UserName Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
@@ -626,17 +627,17 @@ Public Class ATarification
         ElseIf Cashx.Text = Nothing Then
             MessageBox.Show("S'il vous plaît entrer en espèces dans la case prévue", "Cash est vide", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
-        ElseIf Val(Cashx.Text) < Val(TxtPrixaPayerx.Text) Then
+        ElseIf CDbl(Cashx.Text) < CDbl(TxtPrixaPayerx.Text) Then
             MessageBox.Show("S'il vous plaît Inscrivez assez d'argent pour Compute.", "Pas assez d'argent", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         Else
             ' Change is written only when cash exceeds the price; with exact cash Changex keeps
             ' whatever it held. Example: cash of 1000 against 720 gives 280.
-            If Val(Cashx.Text) > Val(TxtPrixaPayerx.Text) Then Changex.Text = Val(Cashx.Text) - Val(TxtPrixaPayerx.Text)
+            If CDbl(Cashx.Text) > CDbl(TxtPrixaPayerx.Text) Then Changex.Text = CDbl(Cashx.Text) - CDbl(TxtPrixaPayerx.Text)
 
-            Cashx.Text = Format(Val(Cashx.Text), "#,##0.00")
-            TxtPrixaPayerx.Text = (Format(Val(TxtPrixaPayerx.Text), "#,##0.00"))
-            TxtReductionx.Text = (Format(Val(TxtReductionx.Text), "#,##0.00"))
+            Cashx.Text = Format(CDbl(Cashx.Text), "#,##0.00")
+            TxtPrixaPayerx.Text = (Format(CDbl(TxtPrixaPayerx.Text), "#,##0.00"))
+            TxtReductionx.Text = (Format(CDbl(TxtReductionx.Text), "#,##0.00"))
         End If
 
 

@@ -22,6 +22,9 @@ Public Class deleteControle
          MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
         If intX = vbYes Then
             TarifeManager.RemoveAt(TarifeManager.Position)
+            ' The form keeps no other save, so the deleted row leaves Tarife.mdb here.
+            Dim TarifeBuilder As New OleDbCommandBuilder(TarifeAdapter)
+            TarifeAdapter.Update(TarifeTable)
         End If
     End Sub
 
@@ -84,10 +87,19 @@ End Sub
 
     Private Sub BtnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDelete.Click
         Dim intX As Integer
+        ' Effacer wants the same user name and password as OK, and counts a refusal as OK does.
+        Pass2Table.DefaultView.Sort = "UserName, Passe"
+        If Pass2Table.DefaultView.Find(New Object() {UserName.Text, Password.Text}) = -1 Then
+            BtnEnter_Click(sender, e)
+            Exit Sub
+        End If
         intX = MessageBox.Show("Are you sure you want to delete this record?", "Delete", _
          MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
         If intX = vbYes Then
             TarifeManager.RemoveAt(TarifeManager.Position)
+            ' The form keeps no other save, so the deleted row leaves Tarife.mdb here.
+            Dim TarifeBuilder As New OleDbCommandBuilder(TarifeAdapter)
+            TarifeAdapter.Update(TarifeTable)
         End If
     End Sub
 End Class

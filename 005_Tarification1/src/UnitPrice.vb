@@ -20,8 +20,9 @@ Public Class UnitPrice
     Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.PriceTableAdapter.Fill(Me.PricesDataSet.Price)
 
-        ' Runs once after the fill, so only the first record shown gets this formatting.
-        PricesTextBox.Text = FormatNumber(PricesTextBox.Text)
+        ' Runs once after the fill, so only the first record shown gets this formatting; with no
+        ' Price row the text stays empty.
+        If PricesTextBox.Text <> "" Then PricesTextBox.Text = FormatNumber(PricesTextBox.Text)
 
     End Sub
 
