@@ -440,6 +440,7 @@ Public Class ATarification
         e.Graphics.DrawLine(Pens.Black, 0, 950, 950, 950)
 
         '---------Company detail
+        MyFont.Dispose()
         MyFont = New Font("bold", 16)
         Dim text5 As String = CompanyName.Text
         Dim textSize5 As SizeF = e.Graphics.MeasureString(text5, MyFont)
@@ -478,6 +479,7 @@ Public Class ATarification
 
         '************************************************************
         '---------PErson detail
+        MyFont.Dispose()
         MyFont = New Font("Arial", 14)
         Dim textt5 As String = lblNom.Text
         Dim textSizes5 As SizeF = e.Graphics.MeasureString(textt5, MyFont)
@@ -610,6 +612,8 @@ Public Class ATarification
         Dim textBoxUserName As String = UserName.Text
         Dim textSizeBoxUserName As SizeF = e.Graphics.MeasureString(textBoxUserName, MyFont)
         e.Graphics.DrawString(textBoxUserName, MyFont, Brushes.Black, 130, 1120)
+        MyFont.Dispose()
+        MyPen.Dispose()
 
     End Sub
 
