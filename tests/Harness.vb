@@ -15,6 +15,8 @@ Friend Module Harness
 
     ''' <summary>The texts of the message boxes shown so far.</summary>
     Friend Boxes As New List(Of String)
+    ''' <summary>How many buttons each of those message boxes offers.</summary>
+    Friend BoxButtons As New List(Of Integer)
     ''' <summary>The answers to the next message boxes; OK when there are none.</summary>
     Friend Answers As New Queue(Of DialogResult)
     ''' <summary>What the test does with a modal window that is not a message box.</summary>
@@ -23,6 +25,7 @@ Friend Module Harness
 
     Friend Sub RunOnUiThread(ByVal body As Action)
         Boxes.Clear()
+        BoxButtons.Clear()
         Answers.Clear()
         OnDialog = Nothing
         DataFolder = Path.Combine(Path.GetTempPath(), "Tarification1-" & Guid.NewGuid().ToString("N"))
@@ -62,6 +65,7 @@ Friend Module Harness
             If Not form.Modal OrElse Not form.Visible Then Continue For
             If form.GetType().Name = "MessageBoxForm" Then
                 Boxes.Add(CStr(form.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form)))
+                BoxButtons.Add(form.Controls.OfType(Of Button)().Count())
                 form.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.OK)
             Else
                 If OnDialog IsNot Nothing Then OnDialog(form)

@@ -68,6 +68,7 @@ Public Class MainWindowTests
         RunOnUiThread(
             Sub()
                 Dim main As ATarification = Start("Martin", "Bernard")
+                Type(main.Trouver, "Bernard")
                 Click(main.BtnFind)
                 Answers.Enqueue(DialogResult.No)
                 Click(main.BtnDelete)
@@ -95,19 +96,21 @@ Public Class FindTests
                 Type(main.Trouver, "dupont")
                 Click(main.BtnFind)
                 Assert.Equal("Dupont", main.TxtNomx.Text)
+                Assert.True(main.BtnDelete.Enabled)
                 Type(main.Trouver, "Durand")
                 Click(main.BtnFind)
                 Assert.Equal("", main.Trouver.Text)
+                Assert.False(main.BtnDelete.Enabled)
                 Type(main.Trouver, "Abcdefghijklmnopqrstu")
                 Click(main.BtnFind)
                 Assert.Equal("", main.Trouver.Text)
                 Type(main.Trouver, "123")
                 Click(main.BtnFind)
                 Assert.Equal("", main.Trouver.Text)
-                Assert.False(main.BtnDelete.Enabled)
                 Click(main.BtnFind)
-                Assert.True(main.BtnDelete.Enabled)
+                Assert.False(main.BtnDelete.Enabled)
                 Assert.Equal("Dupont", main.TxtNomx.Text)
+                Assert.Equal({1, 2, 1, 1, 1}, BoxButtons)
                 Assert.Equal({"Record Trouve de base de donnés",
                               "Aucun dossier n'a été trouvé pour cette requête." & vbNewLine & "Vérifier votre entrée que vous avez entré?",
                               "votre Prénom est Trop long,Ou invalid! .",
@@ -137,7 +140,10 @@ Public Class DateTests
                 Assert.Equal("12", main.TxtPeriodex.Text)
                 Assert.Equal("5", main.TxtPeriodeDeMECx.Text)
                 Assert.Equal("", main.TxtPeriodeACx.Text)
-                Assert.Equal({"1 Months"}, Boxes)
+                Assert.Equal({"2 Months"}, Boxes)
+                main.DtpNaissancex.Value = Date.Today.AddYears(-25).AddMonths(-7)
+                Click(main.BtnAge)
+                Assert.Equal("25", main.TxtAgex.Text)
             End Sub)
     End Sub
 
@@ -159,7 +165,7 @@ Public Class PriceTests
     <InlineData("F", "30", "6", "352", "648", "35.20%")>
     <InlineData("F", "30", "8", "280", "720", "28.00%")>
     <InlineData("F", "25", "4", "360", "640", "36.00%")>
-    <InlineData("F", "25", "7", "424", "576", "42.40%")>
+    <InlineData("F", "25", "7", "280", "720", "28.00%")>
     <InlineData("F", "25", "8", "200", "800", "20.00%")>
     <InlineData("M", "26", "4", "280", "720", "28.00%")>
     <InlineData("M", "26", "5", "190", "810", "19.00%")>
@@ -173,6 +179,7 @@ Public Class PriceTests
                 Execute("Prices.mdb", "UPDATE Price SET Prices = @p0", price)
                 Dim main As ATarification = Calculate(sex, age, horsepower)
                 Assert.Equal({reduction, toPay, percentage}, {main.TxtReductionx.Text, main.TxtPrixaPayerx.Text, main.txtPercentage.Text})
+                Assert.True(Math.Abs(main.TxtPrixaPayerx.ForeColor.GetBrightness() - main.TxtPrixaPayerx.BackColor.GetBrightness()) > 0.5)
                 Assert.Empty(Boxes)
             End Sub)
     End Sub

@@ -479,7 +479,7 @@ Partial Class ATarification
         'TxtPrixaPayerx
         '
         Me.TxtPrixaPayerx.BackColor = System.Drawing.SystemColors.ControlLightLight
-        Me.TxtPrixaPayerx.ForeColor = System.Drawing.SystemColors.Window
+        Me.TxtPrixaPayerx.ForeColor = System.Drawing.SystemColors.WindowText
         Me.TxtPrixaPayerx.Location = New System.Drawing.Point(376, 19)
         Me.TxtPrixaPayerx.Name = "TxtPrixaPayerx"
         Me.TxtPrixaPayerx.ReadOnly = True

@@ -32,6 +32,14 @@ Public Class ATarification
         TarifeCommand.Dispose()
         TarifeAdapter.Dispose()
         TarifeTable.Dispose()
+        Pass1Connection.Close()
+        Pass1Command.Dispose()
+        Pass1Adapter.Dispose()
+        Pass1Table.Dispose()
+        DetailsConnection.Close()
+        DetailsCommand.Dispose()
+        DetailsAdapter.Dispose()
+        DetailsTable.Dispose()
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -191,7 +199,8 @@ Public Class ATarification
             TxtPrixaPayerx.Text = PricesTextBox.Text - Val(TxtReductionx.Text)
 
         ElseIf cboSexx.Text = "F" And Val(TxtAgex.Text) <= 25 And Val(Cbocheveuxx.Text) >= 5 And Cbocheveuxx.Text <= 7 Then
-            TxtReductionx.Text = (((PricesTextBox.Text * 0.2) + (0.1 * (PricesTextBox.Text * 0.8)) + (0.9 * (PricesTextBox.Text * 0.8)) * 0.2))
+            ' Between the 360 and 200 of the tiers beside it: 200 + 80 = 280 on a price of 1000.
+            TxtReductionx.Text = ((PricesTextBox.Text * 0.2) + (0.1 * (PricesTextBox.Text * 0.8)))
             TxtPrixaPayerx.Text = PricesTextBox.Text - Val(TxtReductionx.Text)
 
         ElseIf cboSexx.Text = "F" And Val(TxtAgex.Text) <= 25 And Val(Cbocheveuxx.Text) > 7 Then
@@ -258,40 +267,41 @@ Public Class ATarification
 
     Private Sub BtnAge_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnAge.Click
         ' DateDiff with DayOfYear counts whole days, and dividing by 365.25 averages out leap
-        ' years. Math.Round rounds to nearest, so 9,350 days (25.6 years) gives 26, which then
-        ' counts as over 25 in BtnCalculer_Click. Under about a year only a message is shown and
+        ' years. The age is the completed years: the dates as yyyyMMdd numbers differ by 10000 a
+        ' year, so 25 years and seven months gives 25, which counts as 25 or under in
+        ' BtnCalculer_Click. Under about a year only a message with the whole months is shown and
         ' TxtAgex is left as it was.
         If Int(DateDiff(DateInterval.DayOfYear, DtpNaissancex.Value, Today, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)) / 365.25 > 1 Then
-            TxtAgex.Text = Math.Round(Int(DateDiff(DateInterval.DayOfYear, DtpNaissancex.Value, Today.Date, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)) / 365.25)
+            TxtAgex.Text = Int((Format(Today.Date, "yyyyMMdd") - Format(DtpNaissancex.Value, "yyyyMMdd")) / 10000)
         Else
-            MsgBox((Mid(CStr(Int(DateDiff(DateInterval.DayOfYear, DtpNaissancex.Value, Today, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)) / 365.25), 1, 3) * 10.0 & "Month"))
+            MsgBox((Int(Int(DateDiff(DateInterval.DayOfYear, DtpNaissancex.Value, Today, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)) / 365.25 * 12) & "Month"))
         End If
     End Sub
 
     Private Sub BtnPeriode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPeriode.Click
         ' Same rule as BtnAge_Click, applied to DtpPermisx and written to TxtPeriodex.
         If Int(DateDiff(DateInterval.DayOfYear, DtpPermisx.Value, Today, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)) / 365.25 > 1 Then
-            TxtPeriodex.Text = Math.Round(Int(DateDiff(DateInterval.DayOfYear, DtpPermisx.Value, Today.Date, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)) / 365.25)
+            TxtPeriodex.Text = Int((Format(Today.Date, "yyyyMMdd") - Format(DtpPermisx.Value, "yyyyMMdd")) / 10000)
         Else
-            MsgBox((Mid(CStr(Int(DateDiff(DateInterval.DayOfYear, DtpPermisx.Value, Today, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)) / 365.25), 1, 3) * 10.0 & "Month"))
+            MsgBox((Int(Int(DateDiff(DateInterval.DayOfYear, DtpPermisx.Value, Today, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)) / 365.25 * 12) & "Month"))
         End If
     End Sub
 
     Private Sub BtnPeriMEC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPeriMEC.Click
         ' Same rule as BtnAge_Click, applied to DtpMecx and written to TxtPeriodeDeMECx.
         If Int(DateDiff(DateInterval.DayOfYear, DtpMecx.Value, Today, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)) / 365.25 > 1 Then
-            TxtPeriodeDeMECx.Text = Math.Round(Int(DateDiff(DateInterval.DayOfYear, DtpMecx.Value, Today.Date, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)) / 365.25)
+            TxtPeriodeDeMECx.Text = Int((Format(Today.Date, "yyyyMMdd") - Format(DtpMecx.Value, "yyyyMMdd")) / 10000)
         Else
-            MsgBox((Mid(CStr(Int(DateDiff(DateInterval.DayOfYear, DtpMecx.Value, Today, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)) / 365.25), 1, 3) * 10.0 & "Month"))
+            MsgBox((Int(Int(DateDiff(DateInterval.DayOfYear, DtpMecx.Value, Today, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)) / 365.25 * 12) & "Month"))
         End If
     End Sub
 
     Private Sub BtnPeriAC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPeriAC.Click
         ' Same rule as BtnAge_Click, applied to Dtpacquisationx and written to TxtPeriodeACx.
         If Int(DateDiff(DateInterval.DayOfYear, Dtpacquisationx.Value, Today, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)) / 365.25 > 1 Then
-            TxtPeriodeACx.Text = Math.Round(Int(DateDiff(DateInterval.DayOfYear, Dtpacquisationx.Value, Today.Date, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)) / 365.25)
+            TxtPeriodeACx.Text = Int((Format(Today.Date, "yyyyMMdd") - Format(Dtpacquisationx.Value, "yyyyMMdd")) / 10000)
         Else
-            MsgBox((Mid(CStr(Int(DateDiff(DateInterval.DayOfYear, Dtpacquisationx.Value, Today, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)) / 365.25), 1, 3) * 10.0 & " Months"))
+            MsgBox((Int(Int(DateDiff(DateInterval.DayOfYear, Dtpacquisationx.Value, Today, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)) / 365.25 * 12) & " Months"))
         End If
     End Sub
 
@@ -321,7 +331,7 @@ Public Class ATarification
             Beep()
             MessageBox.Show("Le champ est vide,s'il vous plait Entrez un prénom", "FirstName Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Trouver.Focus()
-            BtnDelete.Enabled = True
+            BtnDelete.Enabled = False
             Exit Sub
 
         ElseIf IsNumeric(Trouver.Text) Then
@@ -350,6 +360,7 @@ Public Class ATarification
 
             MsgBox("Record Trouve de base de donnés", MsgBoxStyle.Information)
             BtnFind.Enabled = True
+            BtnDelete.Enabled = True
             TxtNomx.Visible = True
             TxtPrenomTextBox.Visible = True
             TxtLieuDeNaissancex.Visible = True
@@ -365,9 +376,10 @@ Public Class ATarification
         Else
             'record not found
             ' displays message to user and clear text boxes
-            MsgBox("Aucun dossier n'a été trouvé pour cette requête." & vbNewLine & "Vérifier votre entrée que vous avez entré?", MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.AbortRetryIgnore, "Error")
+            MsgBox("Aucun dossier n'a été trouvé pour cette requête." & vbNewLine & "Vérifier votre entrée que vous avez entré?", MsgBoxStyle.Critical + MsgBoxStyle.YesNo, "Error")
 
             Trouver.Text = ""
+            BtnDelete.Enabled = False
         End If
 
     End Sub
@@ -635,9 +647,9 @@ Public Class ATarification
             MessageBox.Show("S'il vous plaît Inscrivez assez d'argent pour Compute.", "Pas assez d'argent", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         Else
-            ' Change is written only when cash exceeds the price; with exact cash Changex keeps
-            ' whatever it held. Example: cash of 1000 against 720 gives 280.
-            If CDbl(Cashx.Text) > CDbl(TxtPrixaPayerx.Text) Then Changex.Text = CDbl(Cashx.Text) - CDbl(TxtPrixaPayerx.Text)
+            ' Cash is at least the price here, so the change is never negative; exact cash gives 0.
+            ' Example: cash of 1000 against 720 gives 280.
+            Changex.Text = CDbl(Cashx.Text) - CDbl(TxtPrixaPayerx.Text)
 
             Cashx.Text = Format(CDbl(Cashx.Text), "#,##0.00")
             TxtPrixaPayerx.Text = (Format(CDbl(TxtPrixaPayerx.Text), "#,##0.00"))
@@ -679,7 +691,7 @@ Public Class ATarification
     Private Sub BtnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDelete.Click
 
         ' The button is disabled before asking, so each enabling allows one attempt. BtnFind_Click
-        ' enables it again when the search field is empty.
+        ' enables it again when a search finds a customer.
         BtnDelete.Enabled = False
 
         Select Case MessageBox.Show("Are you sure you want to delete this record?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
