@@ -97,6 +97,24 @@ Public Class ChangePasswordTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub EditGivesTheNewPasswordToTheAccountOfThatUserNameAndLeavesTheOthers()
+        RunOnUiThread(
+            Sub()
+                Execute("Pass2.mdb", "INSERT INTO Pass2 (Passe, UserName) VALUES (@p0, @p1)", "0000", "Luc")
+                Click(ShowMainWindow().BtnPriceSet)
+                Click(Tarification1.My.Forms.Loggin1.BtnEdit)
+                Dim change As ChangePassword = Tarification1.My.Forms.ChangePassword
+                Type(change.UserName, "Admin")
+                Type(change.Password, "abcd")
+                Click(change.BtnEnter)
+                Assert.Equal({"Le mot de Passe a été changé"}, Boxes)
+                Dim rows = Query("Pass2.mdb", "SELECT Passe, UserName FROM Pass2 ORDER BY UserName")
+                Assert.Equal({"abcd", "Admin"}, rows(0))
+                Assert.Equal({"0000", "Luc"}, rows(1))
+            End Sub)
+    End Sub
+
 End Class
 
 Public Class CompanyDetailsTests
@@ -135,6 +153,7 @@ Public Class DeleteControleTests
         RunOnUiThread(
             Sub()
                 Execute("Tarife.mdb", "INSERT INTO Tarif (TxtNom) VALUES ('Martin'), ('Bernard')")
+                Click(ShowMainWindow().BtnNext)
                 Dim control As deleteControle = Tarification1.My.Forms.deleteControle
                 control.Show()
                 Answers.Enqueue(DialogResult.Yes)
@@ -144,7 +163,7 @@ Public Class DeleteControleTests
                 Type(control.Password, "1234")
                 Answers.Enqueue(DialogResult.Yes)
                 Click(control.BtnEnter)
-                Assert.Equal({"Martin"}, Query("Tarife.mdb", "SELECT TxtNom FROM Tarif").Select(Function(row) row(0)))
+                Assert.Equal({"Bernard"}, Query("Tarife.mdb", "SELECT TxtNom FROM Tarif").Select(Function(row) row(0)))
             End Sub)
     End Sub
 

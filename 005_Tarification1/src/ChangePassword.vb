@@ -39,6 +39,8 @@ Public Class ChangePassword
         ' Load the data table.
         Pass2Table = New DataTable
         Pass2Adapter.Fill(Pass2Table)
+        ' Update opens the connection again to save.
+        Pass2Connection.Close()
 
         ' Bind the controls.
         Password.DataBindings.Add("Text", Pass2Table, "Passe")
@@ -58,9 +60,19 @@ Public Class ChangePassword
 
         Dim ID As String = Password.Text
 
+        ' The boxes have written into the current row. Where another row already holds the new
+        ' user name, that edit is undone and that row takes the new password instead.
+        Dim Account As DataRowView = Pass2Manager.Current
+        Pass2Table.DefaultView.Sort = "UserName"
+        Dim Index As Integer = Pass2Table.DefaultView.Find(UserName.Text)
+        If Index <> -1 AndAlso Pass2Table.DefaultView(Index).Row IsNot Account.Row Then
+            Account.CancelEdit()
+            Pass2Table.DefaultView(Index)("Passe") = ID
+        End If
+
         Pass2Manager.EndCurrentEdit()
         Pass2Table.DefaultView.Sort = "Passe"
-        Dim Index As Integer = Pass2Table.DefaultView.Find(ID)
+        Index = Pass2Table.DefaultView.Find(ID)
         Pass2Manager.Position = Index
 
         ' Save the changes.
@@ -75,11 +87,14 @@ Public Class ChangePassword
                 MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
-        ' Dispose the command, the adapter and the table.
+    End Sub
+
+    Private Sub ChangePassword_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        ' Enter only hides this form, which may show and save again, so the command, the adapter
+        ' and the table are released when it closes.
         Pass2Command.Dispose()
         Pass2Adapter.Dispose()
         Pass2Table.Dispose()
-
     End Sub
 
 

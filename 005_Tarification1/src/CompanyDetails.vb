@@ -16,6 +16,8 @@ Public Class CompanyDetails
         DetailsAdapter.SelectCommand = DetailsCommand
         DetailsTable = New DataTable
         DetailsAdapter.Fill(DetailsTable)
+        ' Update opens the connection again to save.
+        DetailsConnection.Close()
         ' assigner les colonnes de la database Details.mdb aux champs correspondands 
         AnimationBar.DataBindings.Add("Text", DetailsTable, "AnimationBar")
         CompanyName.DataBindings.Add("Text", DetailsTable, "CompanyName")
@@ -50,11 +52,14 @@ Public Class CompanyDetails
             MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
-        ' These run whether or not the save succeeded.
+    End Sub
+
+    Private Sub CompanyDetails_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        ' Ok only hides this form, which may show and save again, so these are released when it
+        ' closes.
         DetailsCommand.Dispose()
         DetailsAdapter.Dispose()
         DetailsTable.Dispose()
-
     End Sub
 
     Private Sub CmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdCancel.Click

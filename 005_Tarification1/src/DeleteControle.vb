@@ -21,7 +21,11 @@ Public Class deleteControle
         intX = MessageBox.Show("Are you sure you want to delete this record?", "Delete", _
          MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
         If intX = vbYes Then
-            TarifeManager.RemoveAt(TarifeManager.Position)
+            ' The record deleted is the customer that the main window shows, when this form's
+            ' copy of the table holds it.
+            TarifeTable.DefaultView.Sort = "TxtNom"
+            Dim Shown As Integer = TarifeTable.DefaultView.Find(My.Forms.ATarification.TxtNomx.Text)
+            If Shown <> -1 Then TarifeManager.RemoveAt(Shown)
             ' The form keeps no other save, so the deleted row leaves Tarife.mdb here.
             Dim TarifeBuilder As New OleDbCommandBuilder(TarifeAdapter)
             TarifeAdapter.Update(TarifeTable)
@@ -38,6 +42,7 @@ Public Class deleteControle
         Pass2Adapter.SelectCommand = Pass2Command
         Pass2Table = New DataTable()
         Pass2Adapter.Fill(Pass2Table)
+        Pass2Connection.Close()
 
         TarifeConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Tarife.mdb")
 
@@ -47,6 +52,8 @@ Public Class deleteControle
         TarifeAdapter.SelectCommand = TarifeCommand
         TarifeTable = New DataTable()
         TarifeAdapter.Fill(TarifeTable)
+        ' Update opens the connection again for the delete.
+        TarifeConnection.Close()
         TarifeManager = BindingContext(TarifeTable)
 
     End Sub
@@ -96,7 +103,11 @@ End Sub
         intX = MessageBox.Show("Are you sure you want to delete this record?", "Delete", _
          MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
         If intX = vbYes Then
-            TarifeManager.RemoveAt(TarifeManager.Position)
+            ' The record deleted is the customer that the main window shows, when this form's
+            ' copy of the table holds it.
+            TarifeTable.DefaultView.Sort = "TxtNom"
+            Dim Shown As Integer = TarifeTable.DefaultView.Find(My.Forms.ATarification.TxtNomx.Text)
+            If Shown <> -1 Then TarifeManager.RemoveAt(Shown)
             ' The form keeps no other save, so the deleted row leaves Tarife.mdb here.
             Dim TarifeBuilder As New OleDbCommandBuilder(TarifeAdapter)
             TarifeAdapter.Update(TarifeTable)

@@ -59,6 +59,7 @@ Public Class Loggin1
         Pass2Adapter.SelectCommand = Pass2Command
         Pass2Table = New DataTable
         Pass2Adapter.Fill(Pass2Table)
+        Pass2Connection.Close()
     End Sub
 
     Private Sub BtnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnEdit.Click
