@@ -93,24 +93,13 @@ Private Sub BtnExit_Click(ByVal sender As System.Object, ByVal e As System.Event
 End Sub
 
     Private Sub BtnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDelete.Click
-        Dim intX As Integer
         ' Effacer wants the same user name and password as OK, and counts a refusal as OK does.
         Pass2Table.DefaultView.Sort = "UserName, Passe"
         If Pass2Table.DefaultView.Find(New Object() {UserName.Text, Password.Text}) = -1 Then
             BtnEnter_Click(sender, e)
             Exit Sub
         End If
-        intX = MessageBox.Show("Are you sure you want to delete this record?", "Delete", _
-         MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
-        If intX = vbYes Then
-            ' The record deleted is the customer that the main window shows, when this form's
-            ' copy of the table holds it.
-            TarifeTable.DefaultView.Sort = "TxtNom"
-            Dim Shown As Integer = TarifeTable.DefaultView.Find(My.Forms.ATarification.TxtNomx.Text)
-            If Shown <> -1 Then TarifeManager.RemoveAt(Shown)
-            ' The form keeps no other save, so the deleted row leaves Tarife.mdb here.
-            Dim TarifeBuilder As New OleDbCommandBuilder(TarifeAdapter)
-            TarifeAdapter.Update(TarifeTable)
-        End If
+        ' Then it asks and deletes as OK does, but leaves the form shown.
+        Delete()
     End Sub
 End Class
