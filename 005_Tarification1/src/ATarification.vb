@@ -10,14 +10,14 @@ Public Class ATarification
     Private TarifeManager As CurrencyManager
 
 
-    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub ATarification_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         'update database if there was changes
 
         Try
-            Dim MyCommand As OleDbCommandBuilder
+            Dim TarifeBuilder As OleDbCommandBuilder
             ' The builder attaches to TarifeAdapter and generates the insert, update and delete
             ' commands from its SELECT. Without it, Update has no command for changed rows.
-            MyCommand = New OleDbCommandBuilder(TarifeAdapter)
+            TarifeBuilder = New OleDbCommandBuilder(TarifeAdapter)
             ' This is the only place where rows added, edited or removed on this form reach
             ' Tarife.mdb. An error is shown, then closing and the cleanup below still go ahead.
             TarifeAdapter.Update(TarifeTable)
@@ -26,8 +26,8 @@ Public Class ATarification
                 MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
-        ' These objects are created only in Form1_Load, so this cleanup relies on the load having
-        ' completed.
+        ' These objects are created only in ATarification_Load, so this cleanup relies on the load
+        ' having completed.
         TarifeConnection.Close()
         TarifeCommand.Dispose()
         TarifeAdapter.Dispose()
@@ -42,7 +42,7 @@ Public Class ATarification
         DetailsTable.Dispose()
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ATarification_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'establish database connection
         TarifeConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Tarife.mdb")
         ' The connection stays open from here until FormClosing. Each Fill below runs on it
@@ -88,7 +88,7 @@ Public Class ATarification
         txtPercentage.DataBindings.Add("Text", TarifeTable, "TxtDiscount")
         ' Every binding above uses the same TarifeTable instance, so they all share this one
         ' CurrencyManager. Setting its Position moves every bound control to that row together.
-        TarifeManager = CType(Me.BindingContext(TarifeTable), CurrencyManager)
+        TarifeManager = Me.BindingContext(TarifeTable)
         Timer1.Enabled = True
         Me.PriceTableAdapter.Fill(Me.PricesDataSet.Price)
         ' Reformats the first Price row's value for display. With no Price row the text stays
@@ -413,14 +413,14 @@ Public Class ATarification
         '
         ' print a form
         Dim doc As New PrintDocument()
-        Dim marginXNight As Integer
+        Dim SavedPosition As Integer
 
         doc.DocumentName = "Tarif Invoice"
         ' A new document and handler are made on each click, so PrintForm1 draws only for this
         ' preview.
         AddHandler doc.PrintPage, AddressOf PrintForm1
 
-        marginXNight = TarifeManager.Position
+        SavedPosition = TarifeManager.Position
         dlgPreview.Document = doc
         ' ShowDialog blocks until the preview closes, and the preview renders from doc, so the
         ' Dispose below must stay after it.
@@ -428,7 +428,7 @@ Public Class ATarification
 
         doc.Dispose()
 
-        TarifeManager.Position = marginXNight
+        TarifeManager.Position = SavedPosition
 
 
     End Sub
@@ -443,9 +443,7 @@ Public Class ATarification
 
         Dim MyPen As New Pen(Color.Red, 3) 'création d'un style
         Dim MyFont As New Font("Arial", 16, FontStyle.Bold)
-        Dim Caption As String
 
-        Caption = ""
         e.Graphics.DrawLine(Pens.Black, 0, 150, 950, 150)
         e.Graphics.DrawLine(Pens.Black, 0, 500, 950, 500)
         e.Graphics.DrawLine(Pens.Black, 0, 900, 950, 900)
@@ -454,176 +452,117 @@ Public Class ATarification
         '---------Company detail
         MyFont.Dispose()
         MyFont = New Font("bold", 16)
-        Dim text5 As String = CompanyName.Text
-        Dim textSize5 As SizeF = e.Graphics.MeasureString(text5, MyFont)
-        ' The header lines all use textSize5, the company name's width, so the address, telephone
+        Dim CompanyNameSize As SizeF = e.Graphics.MeasureString(CompanyName.Text, MyFont)
+        ' The header lines all use CompanyNameSize, the company name's width, so the address, telephone
         ' and message share the name's left edge. A 250-wide name inside 650 starts 200 units in
         ' from the left margin.
-        e.Graphics.DrawString(text5, MyFont, Brushes.Black, e.MarginBounds.X + CInt(0.5 * (650 - textSize5.Width)), e.MarginBounds.Y - 80)
+        e.Graphics.DrawString(CompanyName.Text, MyFont, Brushes.Black, e.MarginBounds.X + CInt(0.5 * (650 - CompanyNameSize.Width)), e.MarginBounds.Y - 80)
 
         '---------Adresse
-        Dim text As String = Addresse.Text
-        Dim textSize As SizeF = e.Graphics.MeasureString(text, MyFont)
-        e.Graphics.DrawString(text, MyFont, Brushes.Black, e.MarginBounds.X + CInt(0.5 * (650 - textSize5.Width)), e.MarginBounds.Y - 40)
+        e.Graphics.DrawString(Addresse.Text, MyFont, Brushes.Black, e.MarginBounds.X + CInt(0.5 * (650 - CompanyNameSize.Width)), e.MarginBounds.Y - 40)
 
         '---------Telephone
-        Dim text1 As String = Tele.Text
-        Dim textSize1 As SizeF = e.Graphics.MeasureString(text1, MyFont)
-        e.Graphics.DrawString(text1, MyFont, Brushes.Black, e.MarginBounds.X + CInt(0.5 * (650 - textSize5.Width)), e.MarginBounds.Y - 0)
+        e.Graphics.DrawString(Tele.Text, MyFont, Brushes.Black, e.MarginBounds.X + CInt(0.5 * (650 - CompanyNameSize.Width)), e.MarginBounds.Y - 0)
 
         '---------CustomerMessage
-        Dim text2 As String = CustomerMessage.Text
-        Dim textSize2 As SizeF = e.Graphics.MeasureString(text2, MyFont)
-        e.Graphics.DrawString(text2, MyFont, Brushes.Black, e.MarginBounds.X + CInt(0.5 * (650 - textSize5.Width)), e.MarginBounds.Y + 870)
+        e.Graphics.DrawString(CustomerMessage.Text, MyFont, Brushes.Black, e.MarginBounds.X + CInt(0.5 * (650 - CompanyNameSize.Width)), e.MarginBounds.Y + 870)
 
         '---------CustomerCare
-        Dim text3 As String = CustomerCare.Text
-        Dim textSize3 As SizeF = e.Graphics.MeasureString(text3, MyFont)
         ' Centred against 800 instead of 650, so this line sits 75 units further right than the
         ' other header lines.
-        e.Graphics.DrawString(text3, MyFont, Brushes.Black, e.MarginBounds.X + CInt(0.5 * (800 - textSize5.Width)), e.MarginBounds.Y + 910)
+        e.Graphics.DrawString(CustomerCare.Text, MyFont, Brushes.Black, e.MarginBounds.X + CInt(0.5 * (800 - CompanyNameSize.Width)), e.MarginBounds.Y + 910)
 
 
         '---------Time
-        Dim text4 As String = TimeControl.Text
-        Dim textSize4 As SizeF = e.Graphics.MeasureString(text4, MyFont)
-        e.Graphics.DrawString(text4, MyFont, Brushes.Black, 550, 1100)
+        e.Graphics.DrawString(TimeControl.Text, MyFont, Brushes.Black, 550, 1100)
 
         '************************************************************
         '---------PErson detail
         MyFont.Dispose()
         MyFont = New Font("Arial", 14)
-        Dim textt5 As String = lblNom.Text
-        Dim textSizes5 As SizeF = e.Graphics.MeasureString(textt5, MyFont)
-        e.Graphics.DrawString(textt5, MyFont, Brushes.Black, 20, 200)
+        e.Graphics.DrawString(lblNom.Text, MyFont, Brushes.Black, 20, 200)
 
         '---------TxtNomx
-        Dim txtt As String = TxtNomx.Text
-        Dim txSizet As SizeF = e.Graphics.MeasureString(txtt, MyFont)
-        e.Graphics.DrawString(txtt, MyFont, Brushes.Black, 600, 200)
+        e.Graphics.DrawString(TxtNomx.Text, MyFont, Brushes.Black, 600, 200)
 
         '---------Prenom
-        Dim text55 As String = lblPrenom.Text
-        Dim textSize55 As SizeF = e.Graphics.MeasureString(text55, MyFont)
-        e.Graphics.DrawString(text55, MyFont, Brushes.Black, 20, 250)
+        e.Graphics.DrawString(lblPrenom.Text, MyFont, Brushes.Black, 20, 250)
 
         '---------PrenomTextBox
-        Dim texts As String = TxtPrenomTextBox.Text
-        Dim textSizes As SizeF = e.Graphics.MeasureString(texts, MyFont)
-        e.Graphics.DrawString(texts, MyFont, Brushes.Black, 600, 250)
+        e.Graphics.DrawString(TxtPrenomTextBox.Text, MyFont, Brushes.Black, 600, 250)
         '----
         '---------Sexe
-        Dim text555 As String = CboSexLabel.Text
-        Dim text555Size As SizeF = e.Graphics.MeasureString(text555, MyFont)
-        e.Graphics.DrawString(text555, MyFont, Brushes.Black, 20, 300)
+        e.Graphics.DrawString(CboSexLabel.Text, MyFont, Brushes.Black, 20, 300)
 
         '---------SexTextbox
-        Dim text5555 As String = cboSexx.Text
-        Dim text5555Size As SizeF = e.Graphics.MeasureString(text5555, MyFont)
-        e.Graphics.DrawString(text5555, MyFont, Brushes.Black, 600, 300)
+        e.Graphics.DrawString(cboSexx.Text, MyFont, Brushes.Black, 600, 300)
 
         '---------Addressposatl
-        Dim text555Post As String = lblAddress.Text
-        Dim text555SizePost As SizeF = e.Graphics.MeasureString(text555Post, MyFont)
-        e.Graphics.DrawString(text555Post, MyFont, Brushes.Black, 20, 350)
+        e.Graphics.DrawString(lblAddress.Text, MyFont, Brushes.Black, 20, 350)
 
         '---------Addressposatl
-        Dim text5555Post As String = TxtAddressPostalx.Text
-        Dim text5555SizePost As SizeF = e.Graphics.MeasureString(text5555Post, MyFont)
-        e.Graphics.DrawString(text5555Post, MyFont, Brushes.Black, 600, 350)
+        e.Graphics.DrawString(TxtAddressPostalx.Text, MyFont, Brushes.Black, 600, 350)
 
 
         '---------Contact
-        Dim text555cont As String = lblContact.Text
-        Dim text555Sizecont As SizeF = e.Graphics.MeasureString(text555cont, MyFont)
-        e.Graphics.DrawString(text555cont, MyFont, Brushes.Black, 20, 420)
+        e.Graphics.DrawString(lblContact.Text, MyFont, Brushes.Black, 20, 420)
 
         '---------Portable
-        Dim text5555Contact As String = TxtPortablex.Text
-        Dim text5555SizeContact As SizeF = e.Graphics.MeasureString(text5555Contact, MyFont)
-        e.Graphics.DrawString(text5555Contact, MyFont, Brushes.Black, 600, 420)
+        e.Graphics.DrawString(TxtPortablex.Text, MyFont, Brushes.Black, 600, 420)
 
         '************************************************************
         '---------Unit Price
 
-        Dim text5Price As String = lblPrice.Text
-        Dim textSize5Price As SizeF = e.Graphics.MeasureString(text5Price, MyFont)
-        e.Graphics.DrawString(text5Price, MyFont, Brushes.Black, 20, 550)
+        e.Graphics.DrawString(lblPrice.Text, MyFont, Brushes.Black, 20, 550)
 
         '---------TextBox Price
 
-        Dim textPriceBox As String = PricesTextBox.Text
-        Dim textSizePriceBox As SizeF = e.Graphics.MeasureString(textPriceBox, MyFont)
-        e.Graphics.DrawString(textPriceBox, MyFont, Brushes.Black, 600, 550)
+        e.Graphics.DrawString(PricesTextBox.Text, MyFont, Brushes.Black, 600, 550)
 
         '---------Discount
 
-        Dim textReduction As String = lbldiscount.Text
-        Dim textSizeReduction As SizeF = e.Graphics.MeasureString(textReduction, MyFont)
-        e.Graphics.DrawString(textReduction, MyFont, Brushes.Black, 20, 600)
+        e.Graphics.DrawString(lbldiscount.Text, MyFont, Brushes.Black, 20, 600)
 
         '---------TextBox Reduction
 
-        Dim textReductionPercent As String = txtPercentage.Text
-        Dim textSizeReductionPercent As SizeF = e.Graphics.MeasureString(textReductionPercent, MyFont)
-        e.Graphics.DrawString(textReductionPercent, MyFont, Brushes.Black, 600, 600)
+        e.Graphics.DrawString(txtPercentage.Text, MyFont, Brushes.Black, 600, 600)
 
         '---------Reduction
-        Dim text5Reduction As String = lblReduction.Text
-        Dim textSize5Reduction As SizeF = e.Graphics.MeasureString(text5Reduction, MyFont)
-        e.Graphics.DrawString(text5Reduction, MyFont, Brushes.Black, 20, 650)
+        e.Graphics.DrawString(lblReduction.Text, MyFont, Brushes.Black, 20, 650)
 
         '---------TextBox Reduction
 
-        Dim textBoxReduction As String = TxtReductionx.Text
-        Dim textSizeBoxReduction As SizeF = e.Graphics.MeasureString(textBoxReduction, MyFont)
-        e.Graphics.DrawString(textBoxReduction, MyFont, Brushes.Black, 600, 650)
+        e.Graphics.DrawString(TxtReductionx.Text, MyFont, Brushes.Black, 600, 650)
         '-----'
         '---------Prix a payer
-        Dim text5PrixaPayer As String = lblPrixaPayer.Text
-        Dim textSize5PrixaPayer As SizeF = e.Graphics.MeasureString(text5PrixaPayer, MyFont)
-        e.Graphics.DrawString(text5PrixaPayer, MyFont, Brushes.Black, 20, 700)
+        e.Graphics.DrawString(lblPrixaPayer.Text, MyFont, Brushes.Black, 20, 700)
 
         '---------TextBox Prix a payer:
 
-        Dim textBoxPrixaPayer As String = TxtPrixaPayerx.Text
-        Dim textSizeBoxPrixaPayer As SizeF = e.Graphics.MeasureString(textBoxPrixaPayer, MyFont)
-        e.Graphics.DrawString(textBoxPrixaPayer, MyFont, Brushes.Black, 600, 700)
+        e.Graphics.DrawString(TxtPrixaPayerx.Text, MyFont, Brushes.Black, 600, 700)
 
 
         '---------Cash label
-        Dim textCash As String = lblCash.Text
-        Dim textSizeCash As SizeF = e.Graphics.MeasureString(textCash, MyFont)
-        e.Graphics.DrawString(textCash, MyFont, Brushes.Black, 20, 750)
+        e.Graphics.DrawString(lblCash.Text, MyFont, Brushes.Black, 20, 750)
 
 
         '---------TextBox Cash
-        Dim textBoxCash As String = Cashx.Text
-        Dim textSizeBoxCash As SizeF = e.Graphics.MeasureString(textBoxCash, MyFont)
-        e.Graphics.DrawString(textBoxCash, MyFont, Brushes.Black, 600, 750)
+        e.Graphics.DrawString(Cashx.Text, MyFont, Brushes.Black, 600, 750)
 
         '---------Change label
-        Dim textChange As String = lblChange.Text
-        Dim textSizeChange As SizeF = e.Graphics.MeasureString(textChange, MyFont)
-        e.Graphics.DrawString(textChange, MyFont, Brushes.Black, 20, 800)
+        e.Graphics.DrawString(lblChange.Text, MyFont, Brushes.Black, 20, 800)
 
         '---------TextBox Change
-        Dim textBoxChange As String = Changex.Text
-        Dim textSizeBoxChange As SizeF = e.Graphics.MeasureString(textBoxChange, MyFont)
-        e.Graphics.DrawString(textBoxChange, MyFont, Brushes.Black, 600, 800)
+        e.Graphics.DrawString(Changex.Text, MyFont, Brushes.Black, 600, 800)
 
         '######################################################################
         '--------Username
 
-        Dim textUserName As String = "UserName :"
-        Dim textSizeUserName As SizeF = e.Graphics.MeasureString(textUserName, MyFont)
-        e.Graphics.DrawString(textUserName, MyFont, Brushes.Black, 20, 1120)
+        e.Graphics.DrawString("UserName :", MyFont, Brushes.Black, 20, 1120)
 
         '---------TextBox UserName
 
-        Dim textBoxUserName As String = UserName.Text
-        Dim textSizeBoxUserName As SizeF = e.Graphics.MeasureString(textBoxUserName, MyFont)
-        e.Graphics.DrawString(textBoxUserName, MyFont, Brushes.Black, 130, 1120)
+        e.Graphics.DrawString(UserName.Text, MyFont, Brushes.Black, 130, 1120)
         MyFont.Dispose()
         MyPen.Dispose()
 

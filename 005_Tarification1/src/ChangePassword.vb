@@ -20,7 +20,7 @@ Public Class ChangePassword
 
     End Sub
 
-    Private Sub Loggin_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ChangePassword_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim Pass2ConnectionStr As String
         Pass2ConnectionStr = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Pass2.mdb"
@@ -58,7 +58,7 @@ Public Class ChangePassword
 
         ' Find this item and make it the current item
 
-        Dim ID As String = Password.Text
+        Dim NewPassword As String = Password.Text
 
         ' The boxes have written into the current row. Where another row already holds the new
         ' user name, that edit is undone and that row takes the new password instead.
@@ -67,12 +67,12 @@ Public Class ChangePassword
         Dim Index As Integer = Pass2Table.DefaultView.Find(UserName.Text)
         If Index <> -1 AndAlso Pass2Table.DefaultView(Index).Row IsNot Account.Row Then
             Account.CancelEdit()
-            Pass2Table.DefaultView(Index)("Passe") = ID
+            Pass2Table.DefaultView(Index)("Passe") = NewPassword
         End If
 
         Pass2Manager.EndCurrentEdit()
         Pass2Table.DefaultView.Sort = "Passe"
-        Index = Pass2Table.DefaultView.Find(ID)
+        Index = Pass2Table.DefaultView.Find(NewPassword)
         Pass2Manager.Position = Index
 
         ' Save the changes.

@@ -17,10 +17,10 @@ Public Class deleteControle
     Dim NumTries As String
 
     Public Sub Delete()
-        Dim intX As Integer
-        intX = MessageBox.Show("Are you sure you want to delete this record?", "Delete", _
+        Dim Answer As Integer
+        Answer = MessageBox.Show("Are you sure you want to delete this record?", "Delete", _
          MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
-        If intX = vbYes Then
+        If Answer = vbYes Then
             ' The record deleted is the customer that the main window shows, when this form's
             ' copy of the table holds it.
             TarifeTable.DefaultView.Sort = "TxtNom"
@@ -32,7 +32,7 @@ Public Class deleteControle
         End If
     End Sub
 
-    Private Sub Password1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub deleteControle_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Pass2Connection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Pass2.mdb")
 
@@ -69,7 +69,7 @@ Public Class deleteControle
             Delete()
             Me.Hide()
         ElseIf NumTries < 3 Then
-            MsgBox("Mot de Passe invalide!S'il vous palit Essayer de nouveau" & Chr(13) + "Or the Field Is Empty.", MsgBoxStyle.Critical)
+            MsgBox("Mot de Passe invalide!S'il vous palit Essayer de nouveau" & vbCr + "Or the Field Is Empty.", MsgBoxStyle.Critical)
             UserName.Text = ""
             Password.Text = ""
         ElseIf NumTries >= 3 Then

@@ -13,31 +13,31 @@ Public Class Loggin1
     End Sub
 
     Private Sub BtnEnter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnEnter.Click
-        NumTries = CStr(CDbl(NumTries) + 1)
+        NumTries = NumTries + 1
 
         'est pour le mot de passe
         Pass2Table.DefaultView.Sort = "Passe"
-        Dim FindIt1 = Pass2Table.DefaultView.Find(Password.Text)
+        Dim PasswordIndex = Pass2Table.DefaultView.Find(Password.Text)
 
         'est pour le nom de Utilisateur
         Pass2Table.DefaultView.Sort = "UserName"
-        Dim FindIt2 = Pass2Table.DefaultView.Find(UserName.Text)
+        Dim UserNameIndex = Pass2Table.DefaultView.Find(UserName.Text)
 
         Dim SameUser As Boolean = False
-        If FindIt2 <> -1 Then
-            SameUser = (Pass2Table.DefaultView(FindIt2)("Passe").ToString() = Password.Text)
+        If UserNameIndex <> -1 Then
+            SameUser = (Pass2Table.DefaultView(UserNameIndex)("Passe").ToString() = Password.Text)
         End If
 
-        If FindIt1 <> -1 And FindIt2 <> -1 And SameUser Then
+        If PasswordIndex <> -1 And UserNameIndex <> -1 And SameUser Then
             UnitPrice.Show()
             Me.Hide()
 
-        ElseIf CDbl(NumTries) < 3 Then
+        ElseIf NumTries < 3 Then
             MsgBox("Mot de Passe Invalide!" & _
             "s'il vous plait essayer de nouveau" & vbCr & "Ou le champ est vide.", MsgBoxStyle.Critical)
             UserName.Text = ""
             Password.Text = ""
-        ElseIf CDbl(NumTries) >= 3 Then
+        ElseIf NumTries >= 3 Then
             Beep()
             MsgBox("Vous n'êtes pas Autorisé à utiliser ce programme!", MsgBoxStyle.Exclamation)
             UserName.Enabled = False

@@ -5,7 +5,7 @@ Public Class UnitPrice
     ' Les variables de la page UnitPrice
 
     Dim PricesConnection As OleDbConnection
-    Dim PriecesCommand As OleDbCommand
+    Dim PricesCommand As OleDbCommand
     Dim PricesAdapter As OleDbDataAdapter
     Dim PricesTable As New DataTable
     Dim PricesManager As CurrencyManager
@@ -17,7 +17,7 @@ Public Class UnitPrice
     End Sub
 
     ' Le chargement de la page
-    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub UnitPrice_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.PriceTableAdapter.Fill(Me.PricesDataSet.Price)
 
         ' Runs once after the fill, so only the first record shown gets this formatting; with no

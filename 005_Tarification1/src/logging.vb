@@ -17,18 +17,18 @@ Public Class logging
     End Sub
 
     Private Sub BtnEnter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnEnter.Click
-        NumTries = CStr(CDbl(NumTries) + 1) 'il ajoute un plus à chaque fois
+        NumTries = NumTries + 1 'il ajoute un plus à chaque fois
         If Saved_Name = User_NameTextBox.Text And Saved_Pass = PasswordTextBox.Text Then
             User_NameTextBox.Text = vbNullString
             PasswordTextBox.Text = vbNullString
             Me.Hide()
             UnitPrice.Show()
-        ElseIf CDbl(NumTries) < 3 Then
+        ElseIf NumTries < 3 Then
             MsgBox("Invalid Password!Please try again" & _
             vbCr & "Or the Field Is Empty.", MsgBoxStyle.Critical)
             User_NameTextBox.Text = ""
             PasswordTextBox.Text = ""
-        ElseIf CDbl(NumTries) >= 3 Then
+        ElseIf NumTries >= 3 Then
             Beep()
             MsgBox("You are Not Autorized to use this Program!", MsgBoxStyle.Exclamation)
             User_NameTextBox.Enabled = False
