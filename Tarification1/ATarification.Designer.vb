@@ -25,7 +25,7 @@ Partial Class ATarification
         Me.components = New System.ComponentModel.Container()
         Dim TxtPeriodeDeMECLabel As System.Windows.Forms.Label
         Dim DtpacquisationLabel As System.Windows.Forms.Label
-        Dim TxtPerideACLabel As System.Windows.Forms.Label
+        Dim TxtPeriodeACLabel As System.Windows.Forms.Label
         Dim DtpMecLabel As System.Windows.Forms.Label
         Dim DtpPermisLabel As System.Windows.Forms.Label
         Dim TxtLieuDeNaissanceLabel As System.Windows.Forms.Label
@@ -123,7 +123,7 @@ Partial Class ATarification
         Me.TableAdapterManager = New Tarification1.PricesDataSetTableAdapters.TableAdapterManager()
         TxtPeriodeDeMECLabel = New System.Windows.Forms.Label()
         DtpacquisationLabel = New System.Windows.Forms.Label()
-        TxtPerideACLabel = New System.Windows.Forms.Label()
+        TxtPeriodeACLabel = New System.Windows.Forms.Label()
         DtpMecLabel = New System.Windows.Forms.Label()
         DtpPermisLabel = New System.Windows.Forms.Label()
         TxtLieuDeNaissanceLabel = New System.Windows.Forms.Label()
@@ -164,14 +164,14 @@ Partial Class ATarification
         DtpacquisationLabel.TabIndex = 6
         DtpacquisationLabel.Text = "Date d'acquisation:"
         '
-        'TxtPerideACLabel
+        'TxtPeriodeACLabel
         '
-        TxtPerideACLabel.AutoSize = True
-        TxtPerideACLabel.Location = New System.Drawing.Point(5, 44)
-        TxtPerideACLabel.Name = "TxtPerideACLabel"
-        TxtPerideACLabel.Size = New System.Drawing.Size(63, 13)
-        TxtPerideACLabel.TabIndex = 2
-        TxtPerideACLabel.Text = "Periode AC:"
+        TxtPeriodeACLabel.AutoSize = True
+        TxtPeriodeACLabel.Location = New System.Drawing.Point(5, 44)
+        TxtPeriodeACLabel.Name = "TxtPeriodeACLabel"
+        TxtPeriodeACLabel.Size = New System.Drawing.Size(63, 13)
+        TxtPeriodeACLabel.TabIndex = 2
+        TxtPeriodeACLabel.Text = "Periode AC:"
         '
         'DtpMecLabel
         '
@@ -276,7 +276,7 @@ Partial Class ATarification
         '
         Me.GroupBox4.Controls.Add(Me.BtnPeriAC)
         Me.GroupBox4.Controls.Add(Me.BtnPeriMEC)
-        Me.GroupBox4.Controls.Add(TxtPerideACLabel)
+        Me.GroupBox4.Controls.Add(TxtPeriodeACLabel)
         Me.GroupBox4.Controls.Add(Me.TxtPeriodeACx)
         Me.GroupBox4.Controls.Add(TxtPeriodeDeMECLabel)
         Me.GroupBox4.Controls.Add(Me.TxtPeriodeDeMECx)
