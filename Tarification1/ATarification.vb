@@ -453,9 +453,9 @@ Public Class ATarification
         MyFont.Dispose()
         MyFont = New Font("bold", 16)
         Dim CompanyNameSize As SizeF = e.Graphics.MeasureString(CompanyName.Text, MyFont)
-        ' The header lines all use CompanyNameSize, the company name's width, so the address, telephone
-        ' and message share the name's left edge. A 250-wide name inside 650 starts 200 units in
-        ' from the left margin.
+        ' The header lines all use CompanyNameSize, the company name's width, so the address,
+        ' telephone and message share the name's left edge. A 250-wide name inside 650 starts 200
+        ' units in from the left margin.
         e.Graphics.DrawString(CompanyName.Text, MyFont, Brushes.Black, e.MarginBounds.X + CInt(0.5 * (650 - CompanyNameSize.Width)), e.MarginBounds.Y - 80)
 
         '---------Adresse
